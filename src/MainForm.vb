@@ -16,9 +16,18 @@ Public Class MainForm
         FillTables()
     End Sub
 
+    ' Under Mono, a grid that shows its row for new entries while its table fills takes the first filled row
+    ' for the user's own new row: the grids leave that row out until the tables are filled.
     Private Sub FillTables()
+        Dim grids() As DataGridView = {Me.CstrikeDataGridView, Me.DodsDataGridView, Me.Hl2mpDataGridView}
+        For Each grid As DataGridView In grids
+            grid.AllowUserToAddRows = False
+        Next
         Me.CstrikeTableAdapter.Fill(Me.CstrikeDataSet.cstrike)
         Me.DodsTableAdapter.Fill(Me.DodsDataSet.dods)
         Me.Hl2mpTableAdapter.Fill(Me.Hl2mpDataSet.hl2mp)
+        For Each grid As DataGridView In grids
+            grid.AllowUserToAddRows = True
+        Next
     End Sub
 End Class
