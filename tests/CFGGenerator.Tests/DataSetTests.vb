@@ -15,10 +15,11 @@ Public Class DataSetTests
         stream.Position = 0
         Dim copy As DataSet = formatter.Deserialize(stream)
 
+        Dim typedTable As Object = CallByName(copy, table.TableName, CallType.Get)
         Assert.IsType(dataSetType, copy)
-        Assert.IsType(table.GetType(), CallByName(copy, table.TableName, CallType.Get))
-        Assert.Same(copy.Tables(0), CallByName(copy, table.TableName, CallType.Get))
-        Dim row As DataRow = copy.Tables(0).Rows(0)
+        Assert.IsType(table.GetType(), typedTable)
+        Assert.Same(copy.Tables(0), typedTable)
+        Dim row As DataRow = typedTable.Rows(0)
         Assert.Equal(Values(table, ""), Values(table, "").Select(Function(name) CallByName(row, name, CallType.Get)))
     End Sub
 End Class
