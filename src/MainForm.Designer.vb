@@ -36,6 +36,7 @@ Partial Class MainForm
         Me.Hl2mpBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Hl2mpDataSet = New CFG_Generator.hl2mpDataSet
         Me.Hl2mpTableAdapter = New CFG_Generator.hl2mpDataSetTableAdapters.hl2mpTableAdapter
+        Me.AddButton = New System.Windows.Forms.Button
         Me.SaveButton = New System.Windows.Forms.Button
         Me.TabControl.SuspendLayout()
         Me.CstrikeTabPage.SuspendLayout()
@@ -71,6 +72,7 @@ Partial Class MainForm
         '
         'CstrikeDataGridView
         '
+        Me.CstrikeDataGridView.AllowUserToAddRows = False
         Me.CstrikeDataGridView.DataSource = Me.CstrikeBindingSource
         Me.CstrikeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CstrikeDataGridView.Name = "CstrikeDataGridView"
@@ -99,6 +101,7 @@ Partial Class MainForm
         '
         'DodsDataGridView
         '
+        Me.DodsDataGridView.AllowUserToAddRows = False
         Me.DodsDataGridView.DataSource = Me.DodsBindingSource
         Me.DodsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DodsDataGridView.Name = "DodsDataGridView"
@@ -127,6 +130,7 @@ Partial Class MainForm
         '
         'Hl2mpDataGridView
         '
+        Me.Hl2mpDataGridView.AllowUserToAddRows = False
         Me.Hl2mpDataGridView.DataSource = Me.Hl2mpBindingSource
         Me.Hl2mpDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Hl2mpDataGridView.Name = "Hl2mpDataGridView"
@@ -146,11 +150,19 @@ Partial Class MainForm
         '
         Me.Hl2mpTableAdapter.ClearBeforeFill = True
         '
+        'AddButton
+        '
+        Me.AddButton.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.AddButton.Name = "AddButton"
+        Me.AddButton.TabIndex = 1
+        Me.AddButton.Text = "Add"
+        Me.AddButton.UseVisualStyleBackColor = True
+        '
         'SaveButton
         '
         Me.SaveButton.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.SaveButton.Name = "SaveButton"
-        Me.SaveButton.TabIndex = 1
+        Me.SaveButton.TabIndex = 2
         Me.SaveButton.Text = "Save"
         Me.SaveButton.UseVisualStyleBackColor = True
         '
@@ -160,6 +172,7 @@ Partial Class MainForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 450)
         Me.Controls.Add(Me.TabControl)
+        Me.Controls.Add(Me.AddButton)
         Me.Controls.Add(Me.SaveButton)
         Me.Name = "MainForm"
         Me.Text = "CFG Generator"
@@ -195,6 +208,7 @@ Partial Class MainForm
     Friend WithEvents Hl2mpBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Hl2mpDataSet As CFG_Generator.hl2mpDataSet
     Friend WithEvents Hl2mpTableAdapter As CFG_Generator.hl2mpDataSetTableAdapters.hl2mpTableAdapter
+    Friend WithEvents AddButton As System.Windows.Forms.Button
     Friend WithEvents SaveButton As System.Windows.Forms.Button
 
 End Class

@@ -4,6 +4,15 @@ Public Class MainForm
         FillTables()
     End Sub
 
+    ' The grids leave out their row for new entries: a new row is added to the selected tab's table here,
+    ' and typing goes to its hostname.
+    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
+        Dim grid As DataGridView = Me.TabControl.SelectedTab.Controls(0)
+        Dim rows As BindingSource = grid.DataSource
+        grid.CurrentCell = grid.Rows(rows.IndexOf(rows.AddNew())).Cells("hostname")
+        grid.Focus()
+    End Sub
+
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Me.Validate()
         Me.CstrikeBindingSource.EndEdit()
@@ -16,18 +25,9 @@ Public Class MainForm
         FillTables()
     End Sub
 
-    ' Under Mono, a grid that shows its row for new entries while its table fills takes the first filled row
-    ' for the user's own new row: the grids leave that row out until the tables are filled.
     Private Sub FillTables()
-        Dim grids() As DataGridView = {Me.CstrikeDataGridView, Me.DodsDataGridView, Me.Hl2mpDataGridView}
-        For Each grid As DataGridView In grids
-            grid.AllowUserToAddRows = False
-        Next
         Me.CstrikeTableAdapter.Fill(Me.CstrikeDataSet.cstrike)
         Me.DodsTableAdapter.Fill(Me.DodsDataSet.dods)
         Me.Hl2mpTableAdapter.Fill(Me.Hl2mpDataSet.hl2mp)
-        For Each grid As DataGridView In grids
-            grid.AllowUserToAddRows = True
-        Next
     End Sub
 End Class

@@ -13,15 +13,17 @@ Public Class MainFormTests
             form.Show()
             Dim grid As DataGridView = form.Controls.Find("CstrikeDataGridView", True).Single()
             Dim rows As BindingSource = grid.DataSource
+            Dim add As Button = form.Controls.Find("AddButton", True).Single()
             Dim save As Button = form.Controls.Find("SaveButton", True).Single()
             Assert.Equal("stored", grid.Rows(0).Cells("hostname").Value)
 
-            ' What the grid's row for new entries does when the user types in it and moves on.
-            Dim added As DataRowView = rows.AddNew()
-            added("hostname") = "added"
-            added.EndEdit()
+            add.PerformClick()
+            grid.CurrentCell.Value = "added"
+            DirectCast(form.Controls.Find("TabControl", True).Single(), TabControl).SelectedIndex = 2
+            add.PerformClick()
             save.PerformClick()
             Assert.Equal({"stored", "added"}, adapter.GetData().Select(Function(row) row.hostname))
+            Assert.Single(New hl2mpDataSetTableAdapters.hl2mpTableAdapter().GetData())
 
             grid.Rows(1).Cells("hostname").Value = "edited"
             save.PerformClick()
