@@ -13,6 +13,11 @@ Public Class MainForm
         grid.Focus()
     End Sub
 
+    ' Mono's grid hands no MaxInputLength on to its cells, so the edit box itself takes no more than the 100 characters that the text columns hold.
+    Private Sub DataGridView_EditingControlShowing(ByVal sender As System.Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles CstrikeDataGridView.EditingControlShowing, DodsDataGridView.EditingControlShowing, Hl2mpDataGridView.EditingControlShowing
+        CType(e.Control, TextBox).MaxLength = 100
+    End Sub
+
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Me.Validate()
         Me.CstrikeBindingSource.EndEdit()

@@ -19,6 +19,9 @@ Public Class MainFormTests
 
             add.PerformClick()
             grid.CurrentCell.Value = "added"
+            ' The edit box takes no more than the column holds.
+            grid.BeginEdit(False)
+            Assert.Equal(100, DirectCast(grid.EditingControl, TextBox).MaxLength)
             DirectCast(form.Controls.Find("TabControl", True).Single(), TabControl).SelectedIndex = 2
             add.PerformClick()
             save.PerformClick()
