@@ -27,7 +27,7 @@ Namespace System.Data.SqlServerCe
             End Get
         End Property
 
-        ' Each execution runs to its end before it returns: there is nothing to cancel or to prepare ahead.
+        ' Cancel stops nothing and Prepare does nothing: each execution hands its SQL on to SQLite anew.
         Public Overrides Sub Cancel()
         End Sub
 
